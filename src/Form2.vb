@@ -1,0 +1,92 @@
+Imports System.Data.OleDb
+
+Public Class Form2
+
+    ''' <summary>
+    ''' Loads every invoice when the form opens, so the grid is never empty on first show.
+    ''' </summary>
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dbgrid()
+
+    End Sub
+    Private Sub dbgrid()
+        connect.Open()
+        Dim sda As New OleDbDataAdapter
+        Dim dbDataSet As New DataSet
+        Dim query As String
+        ' Cells are read back by index elsewhere, so keep these six columns in this order.
+        query = "SELECT numf as [شماره فاکتور] ,tarikh as [نام جنس],onvan as [تعداد],tel as [فی],adress as [آدرس], qymatkol as [قیمت کل] from factor  "
+        sda = New OleDbDataAdapter(query, connect)
+        sda.Fill(dbDataSet, "tbl")
+        DataGridView1.DataSource = dbDataSet.Tables("tbl")
+        connect.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every keystroke and matches numf exactly, so partial numbers list only exact
+    ''' matches.
+    ''' </summary>
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+
+        connect.Open()
+        Dim sda As New OleDbDataAdapter
+        Dim dbDataSet As New DataSet
+        Dim query As String
+        query = "SELECT numf as [شماره فاکتور] ,tarikh as [نام جنس],onvan as [تعداد],tel as [فی],adress as [آدرس], qymatkol as [قیمت کل] from factor where numf=? "
+        sda = New OleDbDataAdapter(query, connect)
+        ' OLE DB binds ? by position, so the parameter name is not used.
+        sda.SelectCommand.Parameters.AddWithValue("@numf", TextBox1.Text)
+        sda.Fill(dbDataSet, "tbl")
+        DataGridView1.DataSource = dbDataSet.Tables("tbl")
+        connect.Close()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+        dbgrid()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+
+        Form3.litkalaTableAdapter.Connection = connect
+        Form3.litkalaTableAdapter.Fill(Form3.DataSet1.litkala)
+
+        Dim para2 As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
+        ' Throws when no row is selected; indexes 0 to 5 follow the query's column order.
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("numf", DataGridView1.SelectedRows(0).Cells(0).Value.ToString))
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("tarikh", DataGridView1.SelectedRows(0).Cells(1).Value.ToString))
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("onvan", DataGridView1.SelectedRows(0).Cells(2).Value.ToString))
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("tel", DataGridView1.SelectedRows(0).Cells(3).Value.ToString))
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("adress", DataGridView1.SelectedRows(0).Cells(4).Value.ToString))
+        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("qymatkol", DataGridView1.SelectedRows(0).Cells(5).Value.ToString))
+        ' Each name must be a parameter defined in the report.
+        Form3.ReportViewer1.LocalReport.SetParameters(para2)
+        Form3.ReportViewer1.RefreshReport()
+        Form3.Show()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+
+        If MessageBox.Show("آیا برای حذف اطمینان دارید؟", "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            Dim psi As String
+            ' Removes every row sharing this invoice number.
+            psi = CType(DataGridView1.SelectedRows(0).Cells(0).Value, String)
+
+            Dim CmdDB As New OleDbCommand
+            Dim queryi As String
+            queryi = "delete  from factor  where numf=? "
+            connect.Open()
+            CmdDB = New OleDbCommand(queryi, connect)
+            CmdDB.Parameters.AddWithValue("@numf", psi)
+            CmdDB.ExecuteNonQuery()
+            MsgBox("این فاکتور با موفقیت حذف شد", MsgBoxStyle.OkOnly, "توجه")
+            connect.Close()
+
+            ' Reloads all rows, so any filter typed in TextBox1 stops applying.
+            dbgrid()
+
+        End If
+
+    End Sub
+End Class
