@@ -29,6 +29,7 @@ Public Class kala
             Call LoadDatagridview()
             MsgBox("اطلاعات کالا با موفقیت ثبت شد ")
         Catch ex As Exception
+            connect.Close()
             ErrorProvider1.SetError(TextBox1, "اطلاعات ورودی صحیح نیست مجدد سعی کنید")
         End Try
        
