@@ -40,8 +40,9 @@ Public Class InvoiceTests
 
         Dim report = Application.OpenForms.OfType(Of Form3)().Single()
         Dim page = report.ReportViewer1.Controls(0).Text
-        For Each shown In {"numf: 1", "tarikh: 1405/01/10", "onvan: علی", "tel: 0912", "adress: تهران", "qymatkol: 5000", "DataSet1_litkala", "1 | یخچال | 1 | 5000"}
+        For Each shown In {"numf: 1", "tarikh: 1405/01/10", "onvan: علی", "tel: 0912", "adress: تهران", "qymatkol: 5000", "DataSet1_litkala"}
             Assert.Contains(shown, page)
         Next
+        Assert.Single(page.Split({vbCrLf, vbLf}, StringSplitOptions.None), "1 | یخچال | 1 | 5000")
     End Sub
 End Class
