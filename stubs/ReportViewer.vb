@@ -52,9 +52,10 @@ Namespace Global.Microsoft.Reporting.WinForms
         Inherits UserControl
 
         Public ReadOnly Property LocalReport As New LocalReport
-        Private ReadOnly Page As New TextBox With {.Multiline = True, .ReadOnly = True, .Dock = DockStyle.Fill, .ScrollBars = ScrollBars.Both}
+        Private ReadOnly Page As New Label With {.AutoSize = True}
 
         Public Sub New()
+            AutoScroll = True
             Controls.Add(Page)
         End Sub
 
