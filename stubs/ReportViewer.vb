@@ -3,7 +3,6 @@
 ' on RefreshReport the control lists the embedded report's parameters with the values that were
 ' set, then the rows of each data source, read through its BindingSource.
 Imports System.ComponentModel
-Imports System.Xml.Linq
 
 Namespace Global.Microsoft.Reporting.WinForms
 
