@@ -47,12 +47,14 @@ Public Class Form2
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        ' Clicking a cell selects its whole row; with no invoice row selected there is nothing to print.
+        If DataGridView1.SelectedRows.Count = 0 OrElse DataGridView1.SelectedRows(0).IsNewRow Then Exit Sub
 
         Form3.litkalaTableAdapter.Connection = connect
         Form3.litkalaTableAdapter.Fill(Form3.DataSet1.litkala)
 
         Dim para2 As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
-        ' Throws when no row is selected; indexes 0 to 5 follow the query's column order.
+        ' Indexes 0 to 5 follow the query's column order.
         para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("numf", DataGridView1.SelectedRows(0).Cells(0).Value.ToString))
         para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("tarikh", DataGridView1.SelectedRows(0).Cells(1).Value.ToString))
         para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("onvan", DataGridView1.SelectedRows(0).Cells(2).Value.ToString))
@@ -67,6 +69,7 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        If DataGridView1.SelectedRows.Count = 0 OrElse DataGridView1.SelectedRows(0).IsNewRow Then Exit Sub
 
         If MessageBox.Show("آیا برای حذف اطمینان دارید؟", "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim psi As String

@@ -26,6 +26,7 @@ Public Class kala
             ' These steps run only after a successful insert, so on failure the typed values stay
             ' in the boxes for another try.
             Call clen()
+            ErrorProvider1.SetError(TextBox1, "")
             Call LoadDatagridview()
             MsgBox("اطلاعات کالا با موفقیت ثبت شد ")
         Catch ex As Exception

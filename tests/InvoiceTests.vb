@@ -25,7 +25,11 @@ Public Class InvoiceTests
     <Fact>
     Public Sub Deleting_an_invoice_after_Yes_removes_every_row_with_its_number()
         Dim form = Open(Of Form2)(Main.ButtonX3)
-        form.DataGridView1.Rows(2).Selected = True
+        form.TextBox1.Text = "5"
+        Assert.Equal(0, Answering(form.ButtonX2, DialogResult.Yes, DialogResult.OK))
+
+        form.ButtonX3.PerformClick()
+        form.DataGridView1.CurrentCell = form.DataGridView1(4, 2)
 
         Assert.Equal(2, Answering(form.ButtonX2, DialogResult.Yes, DialogResult.OK))
         Assert.Equal({"11"}, Column("SELECT numf FROM factor"))
@@ -35,7 +39,12 @@ Public Class InvoiceTests
     <Fact>
     Public Sub Printing_shows_the_invoice_values_and_its_lines_in_Form3()
         Dim form = Open(Of Form2)(Main.ButtonX3)
-        form.DataGridView1.Rows(0).Selected = True
+        form.TextBox1.Text = "5"
+        form.ButtonX1.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of Form3)())
+
+        form.ButtonX3.PerformClick()
+        form.DataGridView1.CurrentCell = form.DataGridView1(1, 2)
         form.ButtonX1.PerformClick()
 
         Dim report = Application.OpenForms.OfType(Of Form3)().Single()
