@@ -42,11 +42,11 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         dbgrid()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         ' Clicking a cell selects its whole row; with no invoice row selected there is nothing to print.
         If DataGridView1.SelectedRows.Count = 0 OrElse DataGridView1.SelectedRows(0).IsNewRow Then Exit Sub
 
@@ -68,7 +68,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         If DataGridView1.SelectedRows.Count = 0 OrElse DataGridView1.SelectedRows(0).IsNewRow Then Exit Sub
 
         If MessageBox.Show("آیا برای حذف اطمینان دارید؟", "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
