@@ -53,16 +53,16 @@ Public Class Form2
         Form3.litkalaTableAdapter.Connection = connect
         Form3.litkalaTableAdapter.Fill(Form3.DataSet1.litkala)
 
-        Dim para2 As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
+        Dim parameters As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
         ' Indexes 0 to 5 follow the query's column order.
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("numf", DataGridView1.SelectedRows(0).Cells(0).Value.ToString))
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("tarikh", DataGridView1.SelectedRows(0).Cells(1).Value.ToString))
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("onvan", DataGridView1.SelectedRows(0).Cells(2).Value.ToString))
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("tel", DataGridView1.SelectedRows(0).Cells(3).Value.ToString))
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("adress", DataGridView1.SelectedRows(0).Cells(4).Value.ToString))
-        para2.Add(New Microsoft.Reporting.WinForms.ReportParameter("qymatkol", DataGridView1.SelectedRows(0).Cells(5).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("numf", DataGridView1.SelectedRows(0).Cells(0).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("tarikh", DataGridView1.SelectedRows(0).Cells(1).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("onvan", DataGridView1.SelectedRows(0).Cells(2).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("tel", DataGridView1.SelectedRows(0).Cells(3).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("adress", DataGridView1.SelectedRows(0).Cells(4).Value.ToString))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("qymatkol", DataGridView1.SelectedRows(0).Cells(5).Value.ToString))
         ' Each name must be a parameter defined in the report.
-        Form3.ReportViewer1.LocalReport.SetParameters(para2)
+        Form3.ReportViewer1.LocalReport.SetParameters(parameters)
         Form3.ReportViewer1.RefreshReport()
         Form3.Show()
 
@@ -72,16 +72,16 @@ Public Class Form2
         If DataGridView1.SelectedRows.Count = 0 OrElse DataGridView1.SelectedRows(0).IsNewRow Then Exit Sub
 
         If MessageBox.Show("آیا برای حذف اطمینان دارید؟", "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            Dim psi As String
+            Dim numf As String
             ' Removes every row sharing this invoice number.
-            psi = CType(DataGridView1.SelectedRows(0).Cells(0).Value, String)
+            numf = CType(DataGridView1.SelectedRows(0).Cells(0).Value, String)
 
             Dim CmdDB As New OleDbCommand
-            Dim queryi As String
-            queryi = "delete  from factor  where numf=? "
+            Dim query As String
+            query = "delete  from factor  where numf=? "
             connect.Open()
-            CmdDB = New OleDbCommand(queryi, connect)
-            CmdDB.Parameters.AddWithValue("@numf", psi)
+            CmdDB = New OleDbCommand(query, connect)
+            CmdDB.Parameters.AddWithValue("@numf", numf)
             CmdDB.ExecuteNonQuery()
             MsgBox("این فاکتور با موفقیت حذف شد", MsgBoxStyle.OkOnly, "توجه")
             connect.Close()

@@ -48,15 +48,15 @@ Public Class kala
     ''' Fill opens and closes the connection itself when it is closed, so no Open is needed here.
     ''' </summary>
     Private Sub LoadDatagridview()
-        Dim t As New DataSet
-        Dim dataa As New OleDbDataAdapter
+        Dim ds As New DataSet
+        Dim dataAdapter As New OleDbDataAdapter
         Dim cmd As New OleDbCommand
         cmd = connect.CreateCommand
         cmd.CommandText = "Select * from [kala]"
-        dataa.SelectCommand = cmd
-        dataa.Fill(t, "kala")
-        DataGridView1.DataSource = t
-        DataGridView1.DataSource = t.Tables(0)
+        dataAdapter.SelectCommand = cmd
+        dataAdapter.Fill(ds, "kala")
+        DataGridView1.DataSource = ds
+        DataGridView1.DataSource = ds.Tables(0)
         ' Headers are set by index, so the table must have at least six columns in this order.
         DataGridView1.Columns(0).HeaderText = "کد کالا"
         DataGridView1.Columns(1).HeaderText = "نام کالا "
