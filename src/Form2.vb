@@ -11,7 +11,7 @@ Public Class Form2
     End Sub
     Private Sub dbgrid()
         connect.Open()
-        Dim sda As New OleDbDataAdapter
+        Dim sda As OleDbDataAdapter
         Dim dbDataSet As New DataSet
         Dim query As String
         ' Cells are read back by index elsewhere, so keep these six columns in this order.
@@ -29,7 +29,7 @@ Public Class Form2
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
         connect.Open()
-        Dim sda As New OleDbDataAdapter
+        Dim sda As OleDbDataAdapter
         Dim dbDataSet As New DataSet
         Dim query As String
         query = "SELECT numf as [شماره فاکتور] ,tarikh as [نام جنس],onvan as [تعداد],tel as [فی],adress as [آدرس], qymatkol as [قیمت کل] from factor where numf=? "
@@ -74,9 +74,9 @@ Public Class Form2
         If MessageBox.Show("آیا برای حذف اطمینان دارید؟", "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim numf As String
             ' Removes every row sharing this invoice number.
-            numf = CType(DataGridView1.SelectedRows(0).Cells(0).Value, String)
+            numf = DataGridView1.SelectedRows(0).Cells(0).Value
 
-            Dim CmdDB As New OleDbCommand
+            Dim CmdDB As OleDbCommand
             Dim query As String
             query = "delete  from factor  where numf=? "
             connect.Open()

@@ -11,7 +11,7 @@ Public Class frmListProduct
     Private Sub LoadDatagridview()
         Dim ds As New DataSet
         Dim dataAdapter As New OleDbDataAdapter()
-        Dim cmd As New OleDb.OleDbCommand
+        Dim cmd As OleDbCommand
         cmd = connect.CreateCommand()
         cmd.CommandText = "Select * from [kala]"
         dataAdapter.SelectCommand = cmd

@@ -50,7 +50,7 @@ Public Class kala
     Private Sub LoadDatagridview()
         Dim ds As New DataSet
         Dim dataAdapter As New OleDbDataAdapter
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         cmd = connect.CreateCommand
         cmd.CommandText = "Select * from [kala]"
         dataAdapter.SelectCommand = cmd
